@@ -29,8 +29,12 @@ Public Class Form1Tests
         Return CType(form.Controls.Find(name, True)(0), TextBox)
     End Function
 
+    Private Function Item(name As String) As ToolStripItem
+        Return CType(form.Controls("StuBindingNavigator"), BindingNavigator).Items(name)
+    End Function
+
     Private Sub Click(name As String)
-        CType(form.Controls("StuBindingNavigator"), BindingNavigator).Items(name).PerformClick()
+        Item(name).PerformClick()
     End Sub
 
     ' Types into a box and tabs out of it, which pushes the text into the row (Mono's Form.Validate does not).
@@ -44,7 +48,7 @@ Public Class Form1Tests
     Public Sub StartsForm1AndBrowsesTheStudents()
         Assert.Equal(GetType(Form1), GetType(Form1).Assembly.EntryPoint.DeclaringType)
         Assert.Equal({"1", "Ann", "Math", "3.50"}, {Box("IdTextBox").Text, Box("StunameTextBox").Text, Box("MajorTextBox").Text, Box("GpaTextBox").Text})
-        Assert.Equal("of 2", CType(form.Controls("StuBindingNavigator"), BindingNavigator).Items("BindingNavigatorCountItem").Text)
+        Assert.Equal("of 2", Item("BindingNavigatorCountItem").Text)
         Click("BindingNavigatorMoveNextItem")
         Assert.Equal("Bob", Box("StunameTextBox").Text)
     End Sub
